@@ -11,35 +11,34 @@ Public Class Form1
     End Sub
 
     Private Sub Button_Click(sender As Object, e As EventArgs) Handles pbBCancel.Click, pbBPassCross.Click, pbBPassError.Click, pbBPassFore.Click, pbRCancel.Click, pbRPassCross.Click, pbRPassError.Click, pbRPassFore.Click
-        Dim bName As PictureBox = DirectCast(sender, PictureBox)
-        Dim iAction As String
-        iAction = bName.Name
+        Dim action As String
+        action = DirectCast(sender, PictureBox).Name
         ' This matches on the control Name set in the designer, so renaming a picture box makes
         ' its taps fall through silently.
-        Select Case iAction
+        Select Case action
             Case "pbBPassFore"
                 Me.nupBFore.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             Case "pbBPassCross"
                 Me.nupBCross.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             Case "pbBPassError"
                 Me.nupBError.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             Case "pbRPassFore"
                 Me.nupRFore.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             Case "pbRPassCross"
                 Me.nupRCross.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             Case "pbRPassError"
                 Me.nupRError.UpButton()
-                ActionStack.Push(iAction)
+                ActionStack.Push(action)
 
             ' Either cancel undoes the latest count of either team, not only the count on its own
             ' side.
@@ -54,9 +53,9 @@ Public Class Form1
         If ActionStack.Count < 1 Then
             Exit Sub
         End If
-        Dim iLastAction As String
-        iLastAction = ActionStack.Pop
-        Select Case iLastAction
+        Dim lastAction As String
+        lastAction = ActionStack.Pop
+        Select Case lastAction
             Case "pbBPassFore"
                 Me.nupBFore.DownButton()
 
